@@ -1,0 +1,49 @@
+''' <summary>
+''' What row self-check. Its four items map to Chk6ChkedList1 to 4 by position.
+''' </summary>
+Public Class FormChk09
+
+    '起動処理
+    Private Sub FormChk09_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        My.Settings.Reload()
+
+        'CheckedListBox1
+        Call CheckedListBox1.SetItemChecked(0, My.Settings.Chk6ChkedList1)
+        Call CheckedListBox1.SetItemChecked(1, My.Settings.Chk6ChkedList2)
+        Call CheckedListBox1.SetItemChecked(2, My.Settings.Chk6ChkedList3)
+        Call CheckedListBox1.SetItemChecked(3, My.Settings.Chk6ChkedList4)
+
+    End Sub
+
+    'ボタン処理
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+
+        My.Settings.Chk6ChkedList1 = CheckedListBox1.GetItemChecked(0)
+        My.Settings.Chk6ChkedList2 = CheckedListBox1.GetItemChecked(1)
+        My.Settings.Chk6ChkedList3 = CheckedListBox1.GetItemChecked(2)
+        My.Settings.Chk6ChkedList4 = CheckedListBox1.GetItemChecked(3)
+
+        If CheckedListBox1.CheckedItems.Count = CheckedListBox1.Items.Count Then
+            My.Settings.Chk6ChkedCnt = 99
+        Else
+            My.Settings.Chk6ChkedCnt = CheckedListBox1.CheckedItems.Count
+        End If
+
+        My.Settings.SaveFlg = False     '連動するSetting変数に対しユーザーの変更を反映させるときに「True」とする
+
+        My.Settings.Save()
+        My.Settings.Reload()
+
+        Call Me.Close()
+
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+
+        Call Me.Close()
+
+    End Sub
+
+
+End Class
