@@ -1,0 +1,91 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Drives the program as a user does: Form1 is shown, its menu items and buttons are clicked with
+''' PerformClick, and each modal dialog that opens is answered from a Windows Forms timer.
+''' </summary>
+Module Ui
+
+    ' Starts the main window from the stored defaults, registered by the test's own call or not.
+    Public Function Start(Optional registered As Boolean = True, Optional setUp As Action = Nothing) As StartupTool.Form1
+        For Each p As Configuration.SettingsProperty In Settings.Properties
+            Settings(p.Name) = Convert.ChangeType(p.DefaultValue, p.PropertyType)
+        Next
+        If registered Then Settings.LicenseKey2 = Settings.LicenseKey1
+        If setUp IsNot Nothing Then setUp()
+        Settings.Save()
+        Dim main As New StartupTool.Form1
+        main.Show()
+        Application.DoEvents()
+        Return main
+    End Function
+
+    Public ReadOnly Property Settings As StartupTool.My.MySettings
+        Get
+            Return StartupTool.My.MySettings.Default
+        End Get
+    End Property
+
+    ' Each step is run on the next dialog that comes to the top; steps left after 20 s fail the test.
+    Public Sub Answer(ParamArray steps As Action(Of Form)())
+        Dim queue As New Queue(Of Action(Of Form))(steps)
+        Dim last As Form = Nothing
+        Dim ticks As Integer = 0
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick,
+            Sub()
+                ticks += 1
+                Dim top = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso Not TypeOf f Is StartupTool.Form1)
+                If queue.Count = 0 OrElse ticks > 200 Then
+                    t.Stop()
+                    If queue.Count > 0 AndAlso top IsNot Nothing Then top.Close()
+                    Unanswered = queue.Count
+                ElseIf top IsNot Nothing AndAlso top IsNot last Then
+                    last = top
+                    Dim stepToRun = queue.Dequeue()
+                    top.BeginInvoke(Sub() stepToRun(top))
+                End If
+            End Sub
+        Unanswered = 0
+        t.Start()
+    End Sub
+
+    Public Unanswered As Integer
+
+    Public Function Find(Of T As Control)(parent As Control, Optional text As String = Nothing) As T
+        For Each c As Control In parent.Controls
+            If TypeOf c Is T AndAlso (text Is Nothing OrElse c.Text = text) Then Return CType(c, T)
+            Dim inner = Find(Of T)(c, text)
+            If inner IsNot Nothing Then Return inner
+        Next
+        Return Nothing
+    End Function
+
+    Public Sub Click(dialog As Form, text As String)
+        Find(Of Button)(dialog, text).PerformClick()
+    End Sub
+
+    ' Answers a message box with one of its buttons (OK, Cancel, Yes, No).
+    Public Function Reply(button As String) As Action(Of Form)
+        Return Sub(d)
+                   Assert.Equal("MessageBoxForm", d.GetType().Name)
+                   Click(d, button)
+               End Sub
+    End Function
+
+    ' Types a path into a file dialog and presses its Save or Open button.
+    Public Function PickFile(path As String) As Action(Of Form)
+        Return Sub(d)
+                   Find(Of ComboBox)(d).Parent.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                   Dim ok = If(Find(Of Button)(d, "Save"), Find(Of Button)(d, "Open"))
+                   ok.PerformClick()
+               End Sub
+    End Function
+
+    Public Function NewFolder() As String
+        Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(dir)
+        Return dir
+    End Function
+
+End Module
