@@ -26,31 +26,44 @@ Module Ui
         End Get
     End Property
 
-    ' Each step is run on the next dialog that comes to the top; steps left after 20 s fail the test.
+    Private answering As Timer
+    Private pending As New Queue(Of Action(Of Form))
+    Private unexpected As Integer
+
+    ' Each step is run on the next dialog that comes to the top. A dialog that no step is left for,
+    ' or that a step left open for 10 s, is closed and counted in Unanswered.
     Public Sub Answer(ParamArray steps As Action(Of Form)())
-        Dim queue As New Queue(Of Action(Of Form))(steps)
+        If answering IsNot Nothing Then answering.Stop()
+        pending = New Queue(Of Action(Of Form))(steps)
+        unexpected = 0
         Dim last As Form = Nothing
-        Dim ticks As Integer = 0
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick,
+        Dim since As Integer = 0
+        answering = New Timer With {.Interval = 100}
+        AddHandler answering.Tick,
             Sub()
-                ticks += 1
                 Dim top = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso Not TypeOf f Is StartupTool.Form1)
-                If queue.Count = 0 OrElse ticks > 200 Then
-                    t.Stop()
-                    If queue.Count > 0 AndAlso top IsNot Nothing Then top.Close()
-                    Unanswered = queue.Count
-                ElseIf top IsNot Nothing AndAlso top IsNot last Then
-                    last = top
-                    Dim stepToRun = queue.Dequeue()
+                since += 1
+                If top Is Nothing OrElse (top Is last AndAlso since < 100) Then Return
+                Dim stuck = top Is last
+                last = top
+                since = 0
+                If pending.Count = 0 OrElse stuck Then
+                    unexpected += 1
+                    StartupTool.WizFlg = -1
+                    top.BeginInvoke(Sub() top.Close())
+                Else
+                    Dim stepToRun = pending.Dequeue()
                     top.BeginInvoke(Sub() stepToRun(top))
                 End If
             End Sub
-        Unanswered = 0
-        t.Start()
+        answering.Start()
     End Sub
 
-    Public Unanswered As Integer
+    Public ReadOnly Property Unanswered As Integer
+        Get
+            Return pending.Count + unexpected
+        End Get
+    End Property
 
     Public Function Find(Of T As Control)(parent As Control, Optional text As String = Nothing) As T
         For Each c As Control In parent.Controls
@@ -79,6 +92,16 @@ Module Ui
                    Find(Of ComboBox)(d).Parent.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
                    Dim ok = If(Find(Of Button)(d, "Save"), Find(Of Button)(d, "Open"))
                    ok.PerformClick()
+               End Sub
+    End Function
+
+    ' Types the texts into the boxes of the wizard page on top, in order, and presses the button.
+    Public Function Page(button As String, ParamArray texts As String()) As Action(Of Form)
+        Return Sub(d)
+                   For i = 0 To texts.Length - 1
+                       d.Controls("RichTextBox" & (i + 1)).Text = texts(i)
+                   Next
+                   Click(d, button)
                End Sub
     End Function
 
