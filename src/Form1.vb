@@ -740,11 +740,15 @@ catcherr:
     Private Sub HelpHlpToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HelpHlpToolStripMenuItem.Click
         On Error Resume Next
         Process.Start(My.Settings.HelpUrl)
+        ' Mono on Linux opens no URL itself; the desktop's opener then takes it.
+        If Err.Number <> 0 Then Process.Start("xdg-open", My.Settings.HelpUrl)
     End Sub
 
     Private Sub HelpKsnToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HelpKsnToolStripMenuItem.Click
         On Error Resume Next
         Process.Start(My.Settings.KousinUrl)
+        ' Mono on Linux opens no URL itself; the desktop's opener then takes it.
+        If Err.Number <> 0 Then Process.Start("xdg-open", My.Settings.KousinUrl)
     End Sub
 
     Private Sub HelpVerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HelpVerToolStripMenuItem.Click
