@@ -41,7 +41,10 @@ Public Class CloseTests
     <Fact>
     Public Sub ClosingStoresTheBoxTextsAndTheNextStartShowsThem()
         Dim home = NewFolder()
-        Assert.Contains("<value>typed before closing</value>", RunAndClose(home, "typed before closing"))
+        Dim config = RunAndClose(home, "typed before closing")
+        Assert.Contains("<value>typed before closing</value>", config)
+        ' Every stored setting keeps its value: the copy stays unregistered.
+        Assert.Contains("<value>未登録</value>", config)
         ' Closing stores what the boxes show, so the text is kept only if the next start showed it.
         Assert.Contains("<value>typed before closing</value>", RunAndClose(home, ""))
     End Sub

@@ -15,6 +15,16 @@ Namespace My
             End Get
         End Property
 
+        ' Mono's provider writes a user setting that was never set as an empty value, which reads back
+        ' as "" (LicenseKey2 among them): setting each one to itself has its real value written.
+        Private Sub MySettings_SettingsSaving(sender As Object, e As Global.System.ComponentModel.CancelEventArgs) Handles Me.SettingsSaving
+            For Each value As Global.System.Configuration.SettingsPropertyValue In Me.PropertyValues
+                If value.Property.Attributes(GetType(Global.System.Configuration.UserScopedSettingAttribute)) IsNot Nothing Then
+                    value.PropertyValue = value.PropertyValue
+                End If
+            Next
+        End Sub
+
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")> _
         Public Property MinRchtxtbox1() As String
             Get
