@@ -57,23 +57,33 @@ Public Class LicenceAndHelpTests
         main.Hide()
     End Sub
 
-    <Fact>
-    Public Sub HelpAndUpdateOpenTheirPagesInTheBrowser()
+    ' Clicks a help menu item with a recording xdg-open first on PATH and returns what it was given.
+    Private Function OpenedBy(click As Action(Of StartupTool.Form1)) As String
         Dim dir = NewFolder()
         Dim opened = Path.Combine(dir, "opened")
-        File.WriteAllText(Path.Combine(dir, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" >> '" & opened & "'" & vbLf)
+        File.WriteAllText(Path.Combine(dir, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > '" & opened & "'" & vbLf)
         Process.Start("chmod", "+x " & Path.Combine(dir, "xdg-open")).WaitForExit()
-        Environment.SetEnvironmentVariable("PATH", dir & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Dim searchPath = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", dir & ":" & searchPath)
         Dim main = Ui.Start()
-        main.HelpHlpToolStripMenuItem.PerformClick()
-        main.HelpKsnToolStripMenuItem.PerformClick()
+        click(main)
         Dim deadline = DateTime.Now.AddSeconds(10)
-        While (Not File.Exists(opened) OrElse File.ReadAllLines(opened).Length < 2) AndAlso DateTime.Now < deadline
+        While Not File.Exists(opened) AndAlso DateTime.Now < deadline
             Threading.Thread.Sleep(100)
         End While
-        Assert.Equal({Settings.HelpUrl, Settings.KousinUrl}, File.ReadAllLines(opened))
-        Assert.Equal("http://localhost:8080/help.html", Settings.HelpUrl)
+        Environment.SetEnvironmentVariable("PATH", searchPath)
         main.Hide()
+        Return File.ReadAllText(opened).Trim()
+    End Function
+
+    <Fact>
+    Public Sub HelpOpensTheHelpPage()
+        Assert.Equal("http://localhost:8080/help.html", OpenedBy(Sub(main) main.HelpHlpToolStripMenuItem.PerformClick()))
+    End Sub
+
+    <Fact>
+    Public Sub UpdateInfoOpensTheUpdatePage()
+        Assert.Equal("http://localhost:8080/kousin.html", OpenedBy(Sub(main) main.HelpKsnToolStripMenuItem.PerformClick()))
     End Sub
 
 End Class
