@@ -15,20 +15,21 @@ Public Class StartTests
         Assert.Equal("未チェック", main.Button18.Text)
         Assert.Equal("改良中", main.Button1.Text)
         Assert.Equal("完成", main.Button6.Text)
-        Dim editing As ToolStripItem() = {main.SinkiToolStripMenuItem, main.FileToolStripMenuItem, main.SaveToolStripMenuItem, main.ReportToolStripMenuItem, main.WizardToolStripMenuItem}
-        Dim buttons As Button() = {main.Button18, main.Button1, main.Button2, main.Button3, main.Button4, main.Button5, main.Button6}
-        Assert.All(editing, Sub(i) Assert.False(i.Enabled))
-        Assert.All(buttons, Sub(b) Assert.False(b.Enabled))
-        Assert.True(main.KeyToolStripMenuItem.Enabled)
+        AssertEditingEnabled(main, False)
         main.Hide()
 
         main = Ui.Start(True)
-        editing = {main.SinkiToolStripMenuItem, main.FileToolStripMenuItem, main.SaveToolStripMenuItem, main.ReportToolStripMenuItem, main.WizardToolStripMenuItem}
-        buttons = {main.Button18, main.Button1, main.Button2, main.Button3, main.Button4, main.Button5, main.Button6}
-        Assert.All(editing, Sub(i) Assert.True(i.Enabled))
-        Assert.All(buttons, Sub(b) Assert.True(b.Enabled))
-        Assert.False(main.KeyToolStripMenuItem.Enabled)
+        AssertEditingEnabled(main, True)
         main.Hide()
+    End Sub
+
+    ' The editing menus and the seven buttons follow the licence, and ライセンス登録 the opposite.
+    Private Sub AssertEditingEnabled(main As StartupTool.Form1, enabled As Boolean)
+        Dim editing As ToolStripItem() = {main.SinkiToolStripMenuItem, main.FileToolStripMenuItem, main.SaveToolStripMenuItem, main.ReportToolStripMenuItem, main.WizardToolStripMenuItem}
+        Dim buttons As Button() = {main.Button18, main.Button1, main.Button2, main.Button3, main.Button4, main.Button5, main.Button6}
+        Assert.All(editing, Sub(i) Assert.Equal(enabled, i.Enabled))
+        Assert.All(buttons, Sub(b) Assert.Equal(enabled, b.Enabled))
+        Assert.Equal(Not enabled, main.KeyToolStripMenuItem.Enabled)
     End Sub
 
 End Class
