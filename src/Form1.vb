@@ -128,7 +128,8 @@ Public Class Form1
         WizFlg = 1
         ' The wizard dialogs own WizFlg. Each must set it to a page from 1 to 4, to 0 to finish,
         ' or below 0 to stop. Any value above 4 shows no dialog and the loop never ends. The four
-        ' dialog instances are reused, so returning to a page shows the same form object.
+        ' dialog instances are reused, so returning to a page shows the same form object, and are
+        ' disposed when the wizard ends.
         Do While WizFlg > 0
             If WizFlg = 1 Then WizDlg1.ShowDialog()
             If WizFlg = 2 Then WizDlg2.ShowDialog()
@@ -271,6 +272,11 @@ Public Class Form1
         ' returned.
         WizFlg = 0
 
+        WizDlg1.Dispose()
+        WizDlg2.Dispose()
+        WizDlg3.Dispose()
+        WizDlg4.Dispose()
+
         ToolWizard = wizRtn
     End Function
 
@@ -286,6 +292,7 @@ Public Class Form1
         Dim opfilename As String
         Dim i As Integer
         Dim bSwSetting As Boolean
+        Dim bFirstLine As Boolean
         Dim dummy As String
         Dim aryReadStr(25) As String
         Dim rStreamReader As StreamReader
@@ -334,6 +341,7 @@ Public Class Form1
 
                 aryReadStr(i) = ""
                 bSwSetting = False
+                bFirstLine = True
 
                 Do While bSwSetting = False
 
@@ -351,8 +359,9 @@ Public Class Form1
                     If bSwSetting = False Then
                         ' The first line is stored as is and later lines are joined with vbLf, the
                         ' line break RichTextBox uses.
-                        If aryReadStr(i) = "" Then
+                        If bFirstLine Then
                             aryReadStr(i) = dummy
+                            bFirstLine = False
                         Else
                             aryReadStr(i) = aryReadStr(i) & vbLf & dummy
                         End If
@@ -479,12 +488,15 @@ Public Class Form1
 
 catcherr:
         ' If the error came after the assignments above, the Reload below drops them, because Save
-        ' has not run yet. Settings then return to the last saved state.
+        ' has not run yet. Settings then return to the last saved state, and SetDsp shows them again
+        ' in the boxes that SetDspClr emptied.
         On Error Resume Next
+        rStreamReader.Close()
         MsgBox("エラーが発生しました。")
 
         'Waitカーソルを元に戻す
         My.Settings.Reload()
+        Call SetDsp()
         Windows.Forms.Cursor.Current = Cursors.Default
         'フォームを使えるようにする
         Me.Enabled = True
@@ -502,6 +514,7 @@ catcherr:
         Dim strFileName As String
         Dim strWkWriteString As String
         Dim strHozon As String
+        Dim objStreamWriter As StreamWriter
 
         strFileName = ""
         strHozon = ""
@@ -656,7 +669,7 @@ catcherr:
 
             ' Written in Shift_JIS to match the reader. Characters that Shift_JIS cannot hold are
             ' replaced on writing and do not come back on loading.
-            Dim objStreamWriter As New StreamWriter(strFileName, False, System.Text.Encoding.GetEncoding("shift_jis"))
+            objStreamWriter = New StreamWriter(strFileName, False, System.Text.Encoding.GetEncoding("shift_jis"))
             objStreamWriter.Write(strWkWriteString)
             objStreamWriter.Close()
 
@@ -677,6 +690,7 @@ catcherr:
 
 catcherr:
         On Error Resume Next
+        objStreamWriter.Close()
         MsgBox("エラーが発生しました。")
         'Waitカーソルを元に戻す
         My.Settings.Reload()
@@ -878,8 +892,10 @@ catcherr:
         filename = SaveFileDialog1.FileName
 
         'フォルダの保存
-        My.Settings.FileDir = System.IO.Path.GetDirectoryName(filename)
-        My.Settings.Save()
+        If SaveFileDialogDisp = Windows.Forms.DialogResult.OK Then
+            My.Settings.FileDir = System.IO.Path.GetDirectoryName(filename)
+            My.Settings.Save()
+        End If
 
         'オブジェクトを廃棄する
         SaveFileDialog1.Dispose()
@@ -916,8 +932,10 @@ catcherr:
         '選択されたファイル名を返す
         filename = OpenFileDialog1.FileName
         'My.Settings.FileDirはOpenFileDialog1.FileNameのディレクトリになるようにする
-        My.Settings.FileDir = System.IO.Path.GetDirectoryName(filename)
-        My.Settings.Save()
+        If OpenFileDialogDisp = Windows.Forms.DialogResult.OK Then
+            My.Settings.FileDir = System.IO.Path.GetDirectoryName(filename)
+            My.Settings.Save()
+        End If
 
         'オブジェクトを廃棄する
         OpenFileDialog1.Dispose()

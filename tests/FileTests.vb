@@ -96,6 +96,7 @@ Public Class FileTests
         Assert.NotNull(message)
         Assert.Equal("保存済み", Settings.MinRchtxtbox1)
         Assert.True(Settings.Chk3ChkedList2)
+        Assert.Equal("保存済み", main.RichTextBox1.Text)
         Assert.True(main.Enabled)
         main.Hide()
     End Sub
