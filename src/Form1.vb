@@ -293,12 +293,12 @@ Public Class Form1
         Dim i As Integer
         Dim bSwSetting As Boolean
         Dim bFirstLine As Boolean
-        Dim dummy As String
+        Dim strReadLine As String
         Dim aryReadStr(25) As String
         Dim rStreamReader As StreamReader
 
         opfilename = ""
-        dummy = ""
+        strReadLine = ""
         'フラグを初期化
         bSwSetting = False
 
@@ -333,7 +333,7 @@ Public Class Form1
             rStreamReader = New StreamReader(opfilename, System.Text.Encoding.GetEncoding("shift_jis"))
 
             '一行目はDSP読み飛ばし
-            dummy = rStreamReader.ReadLine()
+            strReadLine = rStreamReader.ReadLine()
 
             ' Index i holds field i + 1 of the file. 0 to 8 are the nine main boxes and 9 to 24
             ' are the wizard settings.
@@ -345,25 +345,25 @@ Public Class Form1
 
                 Do While bSwSetting = False
 
-                    dummy = rStreamReader.ReadLine()
+                    strReadLine = rStreamReader.ReadLine()
                     ' At end of file the current field keeps what it has, and every later field
                     ' comes out empty.
-                    If dummy Is Nothing Then Exit Do
+                    If strReadLine Is Nothing Then Exit Do
 
                     ' Field i sits between marker i+1 and marker i+2, because marker 001 was
                     ' skipped above. For example, i = 0 collects lines until "MySettings002", and
                     ' i = 24 stops at "MySettings026", the head of the checkbox block. The marker
                     ' line itself is consumed and never stored.
-                    bSwSetting = ChkReadStr(dummy, (i + 2))
+                    bSwSetting = ChkReadStr(strReadLine, (i + 2))
 
                     If bSwSetting = False Then
                         ' The first line is stored as is and later lines are joined with vbLf, the
                         ' line break RichTextBox uses.
                         If bFirstLine Then
-                            aryReadStr(i) = dummy
+                            aryReadStr(i) = strReadLine
                             bFirstLine = False
                         Else
-                            aryReadStr(i) = aryReadStr(i) & vbLf & dummy
+                            aryReadStr(i) = aryReadStr(i) & vbLf & strReadLine
                         End If
                     End If
                 Loop
